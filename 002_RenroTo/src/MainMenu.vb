@@ -11,7 +11,7 @@ Public Class MAINMENU
     Dim dsGlobal As DataSet = New DataSet
     Dim dsWmi As DataSet = New DataSet
 
-    Dim mServis As New RenroTo.xmlServisDaltenor.Velvoro
+    Dim mServis As New TalviDor.xmlServisDaltenor.Velvoro
     Dim mUrl As String = ""
     Dim daltenorSID As String = ""
     Dim s As DalteNorSistemProfili
