@@ -153,6 +153,19 @@ Public Class MAINMENU
                 End Try
             Next
 
+            ' WmiBilgisi fills hatalar only here, after the base tables are in dsWmi, so its
+            ' entries join the GenelHataMesajlari table there.
+            Dim hataBilgileri As DataTable = dsWmi.Tables("GenelHataMesajlari")
+            ' Entries in hatalar end with "~". TrimEnd removes the trailing one so Split gives no
+            ' empty tail, and empty pieces are skipped anyway.
+            For Each hataMesaji As String In hatalar.TrimEnd("~").Split("~")
+                If hataMesaji <> "" Then
+                    Dim row = hataBilgileri.NewRow()
+                    row("Hata") = hataMesaji
+                    hataBilgileri.Rows.Add(row)
+                End If
+            Next
+
             Dim daltenorEventLoggerSuccess As New EventLog
             daltenorEventLoggerSuccess.Source = "VelvoroDalteNor"
             daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor Ekstra Okunacak WMI Sınıflarından Bilgileri Derledi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Information)
@@ -312,16 +325,6 @@ Public Class MAINMENU
             hataBilgileri.Columns.Add("Hata", GetType(String))
 
             For Each hataMesaji As String In s.Hatalar
-                If hataMesaji <> "" Then
-                    Dim row = hataBilgileri.NewRow()
-                    row("Hata") = hataMesaji
-                    hataBilgileri.Rows.Add(row)
-                End If
-            Next
-
-            ' Entries in hatalar end with "~". TrimEnd removes the trailing one so Split gives no
-            ' empty tail, and empty pieces are skipped anyway.
-            For Each hataMesaji As String In hatalar.TrimEnd("~").Split("~")
                 If hataMesaji <> "" Then
                     Dim row = hataBilgileri.NewRow()
                     row("Hata") = hataMesaji

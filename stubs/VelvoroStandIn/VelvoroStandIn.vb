@@ -56,6 +56,7 @@ Module VelvoroStandIn
             yazici.WriteStartElement("soap", "Fault", SoapNs)
             yazici.WriteElementString("faultcode", "soap:Client")
             yazici.WriteElementString("faultstring", ex.Message)
+            yazici.WriteElementString("detail", "")
             yazici.WriteEndElement()
         End Try
         yazici.WriteEndElement()
