@@ -51,7 +51,9 @@ Public Class ModulTestleri
         Assert.Equal("http://127.0.0.1:1", RegisterdanOku(RegisteryKey.host, "Software\Velvoro\Yalniz32"))
         Assert.Null(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Velvoro\Yalniz32"))
 
-        Assert.ThrowsAny(Of Exception)(Function() RegisterdanOku(RegisteryKey.host, "Software\Velvoro\Yok"))
+        Assert.Equal("https://root.example", RegisterdanOku(RegisteryKey.host, "Software\Velvoro\Yok"))
+        RegisteraYaz(RegisteryKey.sid, "ilk-sid", "Software\Velvoro\Yok")
+        Assert.Equal("ilk-sid", RegisterdanOku(RegisteryKey.sid, "Software\Velvoro\Yok"))
     End Sub
 
     <Fact>

@@ -91,7 +91,7 @@ Public Class ProgramTestleri
             Assert.Equal("", disk("VolumeName"))
             Assert.True(IsDBNull(disk("Compressed")))
             Dim hatalar = Sutun(ds, "GenelHataMesajlari", "Hata")
-            Assert.Contains("Win32_LogicalDisk\VolumeName Sorgulanırken hata: Not found", hatalar)
+            Assert.Single(hatalar, "Win32_LogicalDisk\VolumeName Sorgulanırken hata: Not found")
             Assert.Contains("Win32_LogicalDisk\Access Sorgulanırken hata: Not found", hatalar)
 
             Assert.Null(ds.Tables("Bozuk"))

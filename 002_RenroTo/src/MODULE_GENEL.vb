@@ -63,7 +63,7 @@ Public Module MODULE_GENEL
             Dim msNew As MemoryStream = New MemoryStream(bytDS)
             msNew.Seek(0, SeekOrigin.Begin)
             ' Reads raw deflate data, not gzip.
-            Dim decompressStream As New DeflateStream(msNew, CompressionMode.Decompress, True)
+            Using decompressStream As New DeflateStream(msNew, CompressionMode.Decompress, True)
             ' VB sizes arrays by upper bound, so this holds 32769 bytes.
             Dim bytBuffer(32 * 1024) As Byte
             Dim plus As Integer = 0
@@ -77,6 +77,7 @@ Public Module MODULE_GENEL
                 End Try
             Loop
             Return msOutput.ToArray
+            End Using
         Catch ex As Exception
             Throw New Exception("Sıkıştırılmış bilgi açılamadı. " & ex.ToString)
         Finally
@@ -140,6 +141,8 @@ Public Module MODULE_GENEL
                 ' Falls back to the Wow6432Node path when the key is not found at the given path.
                 reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(keyPath.Replace("Software\", "Software\Wow6432Node\"), False)
             End If
+            ' A key absent at both paths reads as the defaults.
+            If reg Is Nothing Then Return RegisterDefaultDegerleriString(key)
             deger = reg.GetValue(RegisterDegerleriString(key), RegisterDefaultDegerleriString(key))
             Return deger
         Catch ex As Exception
@@ -156,6 +159,8 @@ Public Module MODULE_GENEL
             If reg Is Nothing Then
                 reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(keyPath.Replace("Software\", "Software\Wow6432Node\"), True)
             End If
+            ' A key absent at both paths is created at the given path.
+            If reg Is Nothing Then reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(keyPath)
             reg.SetValue(RegisterDegerleriString(key), deger)
         Catch ex As Exception
             Throw ex

@@ -2,7 +2,7 @@ Imports System.IO
 Imports RenroTo.xmlServisDaltenor
 
 Public Class MAINMENU
-    Dim LogonCredentials As New System.Net.NetworkCredential("user", "password")
+    Dim LogonCredentials As New System.Net.NetworkCredential(System.Configuration.ConfigurationManager.AppSettings("KullaniciAdi"), System.Configuration.ConfigurationManager.AppSettings("Sifre"))
     Dim virtualPathOfServer As String = "/Velvoro/VelvoroDaltenor.asmx"
 
     ''' <summary>
@@ -103,7 +103,7 @@ Public Class MAINMENU
                 Try
                     ' dsGlobal is replaced only when the call returns. On failure it keeps its
                     ' previous contents.
-                    dsGlobal = TarihDuzeltStringToDate(mServis.ff_wmiAlanlariniOku("READ_PASSWORD_PLACEHOLDER", "WS_KEY_PLACEHOLDER"), True)
+                    dsGlobal = TarihDuzeltStringToDate(mServis.ff_wmiAlanlariniOku(System.Configuration.ConfigurationManager.AppSettings("OkumaSifresi"), System.Configuration.ConfigurationManager.AppSettings("WsAnahtari")), True)
                     Exit Do
                 Catch ex As Exception
                     Dim daltenorEventLogger As New EventLog
@@ -389,7 +389,7 @@ Public Class MAINMENU
             mServis.EnableDecompression = True
             mServis.Timeout = 180000
             Try
-                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet("WRITE_PASSWORD_PLACEHOLDER", s.IsletimSistemiUUID, s.BilgisayarAdi, s.YerelIpAdresi, s.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, "WS_KEY_PLACEHOLDER")
+                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet(System.Configuration.ConfigurationManager.AppSettings("YazmaSifresi"), s.IsletimSistemiUUID, s.BilgisayarAdi, s.YerelIpAdresi, s.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, System.Configuration.ConfigurationManager.AppSettings("WsAnahtari"))
                 ' The service reports success as "1". Any other reply becomes the exception
                 ' message and counts as a failed attempt.
                 If kayitSonucu <> "1" Then Throw New Exception(kayitSonucu)
@@ -472,7 +472,8 @@ Public Class MAINMENU
                     Dim drWmi As DataRow = dtWmi.NewRow
                     For Each degerVe_Tipi In output.Split(",")
                         Try
-                            For Each korumalı As String In korumaliDegerler
+                            ' Only this entry's property, so each failed read is recorded once.
+                            For Each korumalı As String In {degerVe_Tipi.Split("/")(0)}
                                 Try
                                     ' The value passes through CStr and then the column's type. A
                                     ' failed read or conversion is recorded and leaves that column
