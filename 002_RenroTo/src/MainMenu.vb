@@ -2,7 +2,7 @@ Imports System.IO
 Imports RenroTo.xmlServisDaltenor
 
 Public Class MAINMENU
-    Dim LogonCredentials As New System.Net.NetworkCredential(System.Configuration.ConfigurationManager.AppSettings("KullaniciAdi"), System.Configuration.ConfigurationManager.AppSettings("Sifre"))
+    Dim LogonCredentials As New System.Net.NetworkCredential(ConfigurationManager.AppSettings("KullaniciAdi"), ConfigurationManager.AppSettings("Sifre"))
     Dim virtualPathOfServer As String = "/Velvoro/VelvoroDaltenor.asmx"
 
     ''' <summary>
@@ -103,7 +103,7 @@ Public Class MAINMENU
                 Try
                     ' dsGlobal is replaced only when the call returns. On failure it keeps its
                     ' previous contents.
-                    dsGlobal = TarihDuzeltStringToDate(mServis.ff_wmiAlanlariniOku(System.Configuration.ConfigurationManager.AppSettings("OkumaSifresi"), System.Configuration.ConfigurationManager.AppSettings("WsAnahtari")), True)
+                    dsGlobal = TarihDuzeltStringToDate(mServis.ff_wmiAlanlariniOku(ConfigurationManager.AppSettings("OkumaSifresi"), ConfigurationManager.AppSettings("WsAnahtari")), True)
                     Exit Do
                 Catch ex As Exception
                     Dim daltenorEventLogger As New EventLog
@@ -389,7 +389,7 @@ Public Class MAINMENU
             mServis.EnableDecompression = True
             mServis.Timeout = 180000
             Try
-                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet(System.Configuration.ConfigurationManager.AppSettings("YazmaSifresi"), s.IsletimSistemiUUID, s.BilgisayarAdi, s.YerelIpAdresi, s.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, System.Configuration.ConfigurationManager.AppSettings("WsAnahtari"))
+                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet(ConfigurationManager.AppSettings("YazmaSifresi"), s.IsletimSistemiUUID, s.BilgisayarAdi, s.YerelIpAdresi, s.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, ConfigurationManager.AppSettings("WsAnahtari"))
                 ' The service reports success as "1". Any other reply becomes the exception
                 ' message and counts as a failed attempt.
                 If kayitSonucu <> "1" Then Throw New Exception(kayitSonucu)
