@@ -14,7 +14,7 @@ Public Class MAINMENU
     Dim mServis As New TalviDor.xmlServisDaltenor.Velvoro
     Dim mUrl As String = ""
     Dim daltenorSID As String = ""
-    Dim s As DalteNorSistemProfili
+    Dim sistemProfili As DalteNorSistemProfili
     ''' <summary>
     ''' This collects WMI read errors as "~"-terminated entries.
     ''' </summary>
@@ -31,10 +31,9 @@ Public Class MAINMENU
         Try
             ' This must be set before the first service request for TLS 1.2 to apply to it.
             Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
-            ' s must exist before any step runs, because every log message, including those in the
-            ' Catch blocks, reads s.BilgisayarAdi.
-            s = New DalteNorSistemProfili
-            Dim daltenorEventLogger As New EventLog
+            ' sistemProfili must exist before any step runs, because every log message, including
+            ' those in the Catch blocks, reads sistemProfili.BilgisayarAdi.
+            sistemProfili = New DalteNorSistemProfili
             ' Every WriteEntry uses this source, so it has to be registered before the first log
             ' write.
             If Not EventLog.SourceExists("VelvoroDalteNor") Then
@@ -66,7 +65,7 @@ Public Class MAINMENU
         Catch ex As Exception
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Hatası!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Hatası!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
         End Try
         Return sonuc
     End Function
@@ -77,11 +76,11 @@ Public Class MAINMENU
             daltenorSID = RegisterdanOku(RegisteryKey.sid, "Software\Velvoro\VelvoroDaltenor")
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("Okunan VelvoroDalteNor Registry Bilgileri:" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "OKUNAN ADRES=" & mUrl, EventLogEntryType.Information)
+            daltenorEventLogger.WriteEntry("Okunan VelvoroDalteNor Registry Bilgileri:" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "OKUNAN ADRES=" & mUrl, EventLogEntryType.Information)
         Catch ex As Exception
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("Registry VelvoroDalteNor Ayarları Okunamadı!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+            daltenorEventLogger.WriteEntry("Registry VelvoroDalteNor Ayarları Okunamadı!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
         End Try
     End Sub
 
@@ -111,19 +110,19 @@ Public Class MAINMENU
                         EventLog.CreateEventSource("VelvoroDalteNor", "Application")
                     End If
                     daltenorEventLogger.Source = "VelvoroDalteNor"
-                    daltenorEventLogger.WriteEntry("VelvoroDalteNor Okunacak WMI Alanlarını Tespit Edemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+                    daltenorEventLogger.WriteEntry("VelvoroDalteNor Okunacak WMI Alanlarını Tespit Edemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
                 End Try
                 System.Threading.Thread.Sleep(New Random().Next(450000, 900000))
             Loop
 
             Dim daltenorEventLoggerSuccess As New EventLog
             daltenorEventLoggerSuccess.Source = "VelvoroDalteNor"
-            daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor Okunacak WMI Alanlarını Sunucudan Aldı!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Information)
+            daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor Okunacak WMI Alanlarını Sunucudan Aldı!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Information)
         Catch ex As Exception
             mServis.Abort()
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Hatası!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Hatası!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
         End Try
     End Sub
 
@@ -149,7 +148,7 @@ Public Class MAINMENU
                 Catch ex As Exception
                     Dim daltenorEventLogger As New EventLog
                     daltenorEventLogger.Source = "VelvoroDalteNor"
-                    daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Sunucudan Ekstra Okunması Beklenen Aşağıdaki WMI Bilgilerini Yerel Bilgisayardan Derleyemedi!" & vbNewLine & "Ekstra WMI bilgisi eksik derlendi ya da derlenemedi." & vbNewLine & "Genel sistem bilgileri tam olarak kaydedilecek." & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "WMI SINIFI=" & row("grup") & vbNewLine & "HATA=" & vbNewLine & ex.Message)
+                    daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Sunucudan Ekstra Okunması Beklenen Aşağıdaki WMI Bilgilerini Yerel Bilgisayardan Derleyemedi!" & vbNewLine & "Ekstra WMI bilgisi eksik derlendi ya da derlenemedi." & vbNewLine & "Genel sistem bilgileri tam olarak kaydedilecek." & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "WMI SINIFI=" & row("grup") & vbNewLine & "HATA=" & vbNewLine & ex.Message)
                 End Try
             Next
 
@@ -168,11 +167,11 @@ Public Class MAINMENU
 
             Dim daltenorEventLoggerSuccess As New EventLog
             daltenorEventLoggerSuccess.Source = "VelvoroDalteNor"
-            daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor Ekstra Okunacak WMI Sınıflarından Bilgileri Derledi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Information)
+            daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor Ekstra Okunacak WMI Sınıflarından Bilgileri Derledi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Information)
         Catch ex As Exception
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Sunucudan Ekstra Okunması Beklenen WMI Bilgilerini Yerel Bilgisayardan Derleyemedi!" & vbNewLine & "Ekstra WMI bilgisi eksik derlendi ya da derlenemedi." & vbNewLine & "Genel sistem bilgileri tam olarak kaydedilecek." & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+            daltenorEventLogger.WriteEntry("VelvoroDalteNor WMI Derleyici Sunucudan Ekstra Okunması Beklenen WMI Bilgilerini Yerel Bilgisayardan Derleyemedi!" & vbNewLine & "Ekstra WMI bilgisi eksik derlendi ya da derlenemedi." & vbNewLine & "Genel sistem bilgileri tam olarak kaydedilecek." & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
         End Try
     End Sub
 
@@ -193,14 +192,14 @@ Public Class MAINMENU
 
             Dim yBilgisayarAdi As DataRow = genelSistemBilgileri.NewRow()
 
-            yBilgisayarAdi("BilgisayarAdi") = s.BilgisayarAdi
-            yBilgisayarAdi("OS") = s.IsletimSistemi
-            yBilgisayarAdi("OSGuid") = s.IsletimSistemiUUID
+            yBilgisayarAdi("BilgisayarAdi") = sistemProfili.BilgisayarAdi
+            yBilgisayarAdi("OS") = sistemProfili.IsletimSistemi
+            yBilgisayarAdi("OSGuid") = sistemProfili.IsletimSistemiUUID
             ' DataRow lookup by column name falls back to a case-insensitive match, so "OSSerino"
             ' resolves to the "OSSeriNo" column.
-            yBilgisayarAdi("OSSerino") = s.IsletimSistemiSeriNo
-            yBilgisayarAdi("MainBoard") = s.MainBoard
-            yBilgisayarAdi("MainBoardSerino") = s.MainBoardSeriNo
+            yBilgisayarAdi("OSSerino") = sistemProfili.IsletimSistemiSeriNo
+            yBilgisayarAdi("MainBoard") = sistemProfili.MainBoard
+            yBilgisayarAdi("MainBoardSerino") = sistemProfili.MainBoardSeriNo
             genelSistemBilgileri.Rows.Add(yBilgisayarAdi)
 
             'Bilgisayara kurulu yazılımlar
@@ -208,7 +207,7 @@ Public Class MAINMENU
             kurulumBilgileri.Columns.Add("Software", GetType(String))
 
 
-                For Each kurulum As String In s.Yazilimlar
+                For Each kurulum As String In sistemProfili.Yazilimlar
                 Dim row = kurulumBilgileri.NewRow()
                 row("Software") = kurulum
                 kurulumBilgileri.Rows.Add(row)
@@ -220,7 +219,7 @@ Public Class MAINMENU
             ramBilgileri.Columns.Add("Ram", GetType(String))
 
 
-                For Each ram As String In s.MemoryBilgileri
+                For Each ram As String In sistemProfili.MemoryBilgileri
                 Dim row = ramBilgileri.NewRow()
                 row("Ram") = ram
                 ramBilgileri.Rows.Add(row)
@@ -232,7 +231,7 @@ Public Class MAINMENU
             Dim cpuBilgileri As DataTable = New DataTable("GenelCpuBilgisi")
             cpuBilgileri.Columns.Add("Cpu", GetType(String))
 
-            For Each cpu As String In s.CpuBilgileri
+            For Each cpu As String In sistemProfili.CpuBilgileri
                 Dim row = cpuBilgileri.NewRow()
                 row("Cpu") = cpu
                 cpuBilgileri.Rows.Add(row)
@@ -244,7 +243,7 @@ Public Class MAINMENU
             Dim diskBilgileri As DataTable = New DataTable("GenelDiskBilgisi")
             diskBilgileri.Columns.Add("Disk", GetType(String))
 
-            For Each diskBilgisi As String In s.DiskBilgileri
+            For Each diskBilgisi As String In sistemProfili.DiskBilgileri
                 Dim row = diskBilgileri.NewRow()
                 row("Disk") = diskBilgisi
                 diskBilgileri.Rows.Add(row)
@@ -255,7 +254,7 @@ Public Class MAINMENU
             Dim cddvdBilgileri As DataTable = New DataTable("GenelCdDvdBilgisi")
             cddvdBilgileri.Columns.Add("CdDvd", GetType(String))
 
-            For Each cddvdBilgisi As String In s.CdDvdBilgileri
+            For Each cddvdBilgisi As String In sistemProfili.CdDvdBilgileri
                 Dim row = cddvdBilgileri.NewRow()
                 row("CdDvd") = cddvdBilgisi
                 cddvdBilgileri.Rows.Add(row)
@@ -267,7 +266,7 @@ Public Class MAINMENU
             Dim seskartiBilgileri As DataTable = New DataTable("GenelSesKartiBilgisi")
             seskartiBilgileri.Columns.Add("Sound", GetType(String))
 
-            For Each seskartiBilgisi As String In s.SesKartiBilgileri
+            For Each seskartiBilgisi As String In sistemProfili.SesKartiBilgileri
                 Dim row = seskartiBilgileri.NewRow()
                 row("Sound") = seskartiBilgisi
                 seskartiBilgileri.Rows.Add(row)
@@ -279,7 +278,7 @@ Public Class MAINMENU
             Dim videokartiBilgileri As DataTable = New DataTable("GenelEkranKartiBilgisi")
             videokartiBilgileri.Columns.Add("Video", GetType(String))
 
-            For Each videokartiBilgisi As String In s.EkranKartiBilgileri
+            For Each videokartiBilgisi As String In sistemProfili.EkranKartiBilgileri
                 Dim row = videokartiBilgileri.NewRow()
                 row("Video") = videokartiBilgisi
                 videokartiBilgileri.Rows.Add(row)
@@ -290,7 +289,7 @@ Public Class MAINMENU
             Dim networkkartiBilgileri As DataTable = New DataTable("GenelNetworkKartiBilgisi")
             networkkartiBilgileri.Columns.Add("Ethernet", GetType(String))
 
-            For Each networkkartiBilgisi As String In s.NetworkKartiBilgileri
+            For Each networkkartiBilgisi As String In sistemProfili.NetworkKartiBilgileri
                 Dim row = networkkartiBilgileri.NewRow()
                 row("Ethernet") = networkkartiBilgisi
                 networkkartiBilgileri.Rows.Add(row)
@@ -302,7 +301,7 @@ Public Class MAINMENU
             Dim monitorBilgileri As DataTable = New DataTable("GenelMonitorBilgisi")
             monitorBilgileri.Columns.Add("Monitor", GetType(String))
 
-            For Each monitorBilgisi As String In s.MonitorBilgileri
+            For Each monitorBilgisi As String In sistemProfili.MonitorBilgileri
                 Dim row = monitorBilgileri.NewRow()
                 row("Monitor") = monitorBilgisi
                 monitorBilgileri.Rows.Add(row)
@@ -313,7 +312,7 @@ Public Class MAINMENU
             Dim printerBilgileri As DataTable = New DataTable("GenelPrinterBilgisi")
             printerBilgileri.Columns.Add("Printer", GetType(String))
 
-            For Each printerBilgisi As String In s.PrinterBilgileri
+            For Each printerBilgisi As String In sistemProfili.PrinterBilgileri
                 Dim row = printerBilgileri.NewRow()
                 row("Printer") = printerBilgisi
                 printerBilgileri.Rows.Add(row)
@@ -324,7 +323,7 @@ Public Class MAINMENU
             Dim hataBilgileri As DataTable = New DataTable("GenelHataMesajlari")
             hataBilgileri.Columns.Add("Hata", GetType(String))
 
-            For Each hataMesaji As String In s.Hatalar
+            For Each hataMesaji As String In sistemProfili.Hatalar
                 If hataMesaji <> "" Then
                     Dim row = hataBilgileri.NewRow()
                     row("Hata") = hataMesaji
@@ -347,7 +346,7 @@ Public Class MAINMENU
         Catch ex As Exception
             Dim daltenorEventLogger As New EventLog
             daltenorEventLogger.Source = "VelvoroDalteNor"
-            daltenorEventLogger.WriteEntry("VelvoroDalteNor Genel Sistem Bilgilerini Tabloya Ekleyemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+            daltenorEventLogger.WriteEntry("VelvoroDalteNor Genel Sistem Bilgilerini Tabloya Ekleyemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
         End Try
     End Sub
 
@@ -377,7 +376,7 @@ Public Class MAINMENU
             If sayac >= 6 Then
                 Dim daltenorEventLogger As New EventLog
                 daltenorEventLogger.Source = "VelvoroDalteNor"
-                daltenorEventLogger.WriteEntry("VelvoroDalteNor Bilgileri Toplam " & sayac.ToString & " Denemede Kaydedemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Warning)
+                daltenorEventLogger.WriteEntry("VelvoroDalteNor Bilgileri Toplam " & sayac.ToString & " Denemede Kaydedemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl, EventLogEntryType.Warning)
                 Exit Sub
             End If
             ' daltenorSID is copied before the upload so the check below can tell whether the service
@@ -389,7 +388,7 @@ Public Class MAINMENU
             mServis.EnableDecompression = True
             mServis.Timeout = 180000
             Try
-                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet(ConfigurationManager.AppSettings("YazmaSifresi"), s.IsletimSistemiUUID, s.BilgisayarAdi, s.YerelIpAdresi, s.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, ConfigurationManager.AppSettings("WsAnahtari"))
+                Dim kayitSonucu As String = mServis.ff_wmiAlanlariniKaydet(ConfigurationManager.AppSettings("YazmaSifresi"), sistemProfili.IsletimSistemiUUID, sistemProfili.BilgisayarAdi, sistemProfili.YerelIpAdresi, sistemProfili.IsletimSistemi, daltenorSID, AdSoyad, AdSoyadAciklama, dsWmi, ConfigurationManager.AppSettings("WsAnahtari"))
                 ' The service reports success as "1". Any other reply becomes the exception
                 ' message and counts as a failed attempt.
                 If kayitSonucu <> "1" Then Throw New Exception(kayitSonucu)
@@ -397,14 +396,14 @@ Public Class MAINMENU
                 daltenorEventLoggerSuccess.Source = "VelvoroDalteNor"
                 ' The next run time in this message is just Now plus one day. Nothing in this
                 ' method schedules it.
-                daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor WMI Bilgilerini Sunucuya Kaydetti!" & vbNewLine & "Bu mesajdan hemen öncesinde uyarı mesajı alınmışsa kaydedilen içerik hatalı ya da eksik olabilir." & vbNewLine & "Bir sonraki çalışma zamanı " & Now.AddDays(1).ToString("dd/MM/yyyy HH:mm:ss") & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "AD SOYAD=" & AdSoyad, EventLogEntryType.Information)
+                daltenorEventLoggerSuccess.WriteEntry("VelvoroDalteNor WMI Bilgilerini Sunucuya Kaydetti!" & vbNewLine & "Bu mesajdan hemen öncesinde uyarı mesajı alınmışsa kaydedilen içerik hatalı ya da eksik olabilir." & vbNewLine & "Bir sonraki çalışma zamanı " & Now.AddDays(1).ToString("dd/MM/yyyy HH:mm:ss") & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "AD SOYAD=" & AdSoyad, EventLogEntryType.Information)
                 islemsonucu = True
 
                 If DaltenorSidTampon <> daltenorSID Then
                     RegisteraYaz(RegisteryKey.sid, daltenorSID, "Software\Velvoro\VelvoroDaltenor")
                     Dim daltenorEventLoggerEsitlendi As New EventLog
                     daltenorEventLoggerEsitlendi.Source = "VelvoroDalteNor"
-                    daltenorEventLoggerEsitlendi.WriteEntry("VelvoroDalteNor SID Registry'e Kaydedildi!" & vbNewLine & "HATALISID=" & DaltenorSidTampon & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "AD SOYAD=" & AdSoyad, EventLogEntryType.Information)
+                    daltenorEventLoggerEsitlendi.WriteEntry("VelvoroDalteNor SID Registry'e Kaydedildi!" & vbNewLine & "HATALISID=" & DaltenorSidTampon & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "AD SOYAD=" & AdSoyad, EventLogEntryType.Information)
                 End If
 
                 Exit Do
@@ -413,7 +412,7 @@ Public Class MAINMENU
                 mServis.Abort()
                 Dim daltenorEventLogger As New EventLog
                 daltenorEventLogger.Source = "VelvoroDalteNor"
-                daltenorEventLogger.WriteEntry("VelvoroDalteNor Bilgileri " & sayac.ToString & ".Denemede Kaydedemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & s.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
+                daltenorEventLogger.WriteEntry("VelvoroDalteNor Bilgileri " & sayac.ToString & ".Denemede Kaydedemedi!" & vbNewLine & "SID=" & daltenorSID & vbNewLine & "BİLGİSAYAR=" & sistemProfili.BilgisayarAdi & vbNewLine & "ADRES=" & mUrl & vbNewLine & "HATA=" & vbNewLine & ex.Message, EventLogEntryType.Warning)
             End Try
             System.Threading.Thread.Sleep(New Random().Next(120000, 360000))
         Loop
