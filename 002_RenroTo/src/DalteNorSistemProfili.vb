@@ -97,8 +97,8 @@ Public Class DalteNorSistemProfili
             Dim oEnum As New System.Management.EnumerationOptions
             oEnum.ReturnImmediately = True
             oEnum.Timeout = New TimeSpan(0, 1, 0)
-            Dim oWtk As New System.Management.ManagementObjectSearcher(oMs.Path.ToString(), "select * from " & sinif, oEnum)
-            For Each oRes As System.Management.ManagementObject In oWtk.Get
+            Dim oSearcher As New System.Management.ManagementObjectSearcher(oMs.Path.ToString(), "select * from " & sinif, oEnum)
+            For Each oRes As System.Management.ManagementObject In oSearcher.Get
                 isle(oRes)
             Next
         Catch ex As Exception

@@ -419,17 +419,15 @@ Public Class MAINMENU
     End Sub
 
     ''' <summary>
-    ''' output has the form "Name/Type,Name/Type". For example, "Caption/String,Capacity/Int64"
+    ''' degerler has the form "Name/Type,Name/Type". For example, "Caption/String,Capacity/Int64"
     ''' gives a String column defaulting to "" and an Int64 column defaulting to 0. An entry without
     ''' "/" or a repeated name throws here, outside the Try, so the caller's per-row handler catches
     ''' it.
     ''' </summary>
-    Private Function WmiBilgisi(wmi As String, output As String) As DataTable
+    Private Function WmiBilgisi(wmi As String, degerler As String) As DataTable
         Dim dtWmi As New DataTable
-        Dim korumaliDegerler As New ArrayList
-        For Each degerVe_Tipi In output.Split(",")
+        For Each degerVe_Tipi In degerler.Split(",")
             Dim deger As String = degerVe_Tipi.Split("/")(0)
-            korumaliDegerler.Add(deger)
             Dim vTipi As String = degerVe_Tipi.Split("/")(1)
             Select Case vTipi
                 Case "Int16"
@@ -464,26 +462,24 @@ Public Class MAINMENU
             oEnum.ReturnImmediately = True
             ' Each query gets a one-minute timeout.
             oEnum.Timeout = New TimeSpan(0, 1, 0)
-            Dim oWtk As New System.Management.ManagementObjectSearcher(oMs.Path.ToString(), "select * from " & wmi, oEnum)
-            Dim oResult As System.Management.ManagementObjectCollection = oWtk.Get
+            Dim oSearcher As New System.Management.ManagementObjectSearcher(oMs.Path.ToString(), "select * from " & wmi, oEnum)
+            Dim oResult As System.Management.ManagementObjectCollection = oSearcher.Get
             If Not oResult Is Nothing Then
                 For Each oRes As System.Management.ManagementObject In oResult
                     Dim drWmi As DataRow = dtWmi.NewRow
-                    For Each degerVe_Tipi In output.Split(",")
+                    For Each degerVe_Tipi In degerler.Split(",")
                         Try
-                            ' Only this entry's property, so each failed read is recorded once.
-                            For Each korumalı As String In {degerVe_Tipi.Split("/")(0)}
-                                Try
-                                    ' The value passes through CStr and then the column's type. A
-                                    ' failed read or conversion is recorded and leaves that column
-                                    ' at its default.
-                                    drWmi(korumalı) = CStr(oRes(korumalı))
-                                Catch ex As Exception
-                                    ' Each entry ends with "~", the separator that is split on
-                                    ' when the error table is built.
-                                    hatalar = hatalar & wmi & "\" & korumalı & " Sorgulanırken hata: " & ex.Message & "~"
-                                End Try
-                            Next
+                            Dim deger As String = degerVe_Tipi.Split("/")(0)
+                            Try
+                                ' The value passes through CStr and then the column's type. A
+                                ' failed read or conversion is recorded and leaves that column
+                                ' at its default.
+                                drWmi(deger) = CStr(oRes(deger))
+                            Catch ex As Exception
+                                ' Each entry ends with "~", the separator that is split on
+                                ' when the error table is built.
+                                hatalar = hatalar & wmi & "\" & deger & " Sorgulanırken hata: " & ex.Message & "~"
+                            End Try
                         Catch ex As Exception
                             hatalar = hatalar & wmi & " Sorgulanırken hata: " & ex.Message & "~"
                         End Try
