@@ -190,17 +190,15 @@ Public Class MAINMENU
                 genelSistemBilgileri.Columns.Add("MainBoard", GetType(String))
                 genelSistemBilgileri.Columns.Add("MainBoardSeriNo", GetType(String))
 
-            Dim yBilgisayarAdi As DataRow = genelSistemBilgileri.NewRow()
+            Dim genelSistemSatiri As DataRow = genelSistemBilgileri.NewRow()
 
-            yBilgisayarAdi("BilgisayarAdi") = sistemProfili.BilgisayarAdi
-            yBilgisayarAdi("OS") = sistemProfili.IsletimSistemi
-            yBilgisayarAdi("OSGuid") = sistemProfili.IsletimSistemiUUID
-            ' DataRow lookup by column name falls back to a case-insensitive match, so "OSSerino"
-            ' resolves to the "OSSeriNo" column.
-            yBilgisayarAdi("OSSerino") = sistemProfili.IsletimSistemiSeriNo
-            yBilgisayarAdi("MainBoard") = sistemProfili.MainBoard
-            yBilgisayarAdi("MainBoardSerino") = sistemProfili.MainBoardSeriNo
-            genelSistemBilgileri.Rows.Add(yBilgisayarAdi)
+            genelSistemSatiri("BilgisayarAdi") = sistemProfili.BilgisayarAdi
+            genelSistemSatiri("OS") = sistemProfili.IsletimSistemi
+            genelSistemSatiri("OSGuid") = sistemProfili.IsletimSistemiUUID
+            genelSistemSatiri("OSSeriNo") = sistemProfili.IsletimSistemiSeriNo
+            genelSistemSatiri("MainBoard") = sistemProfili.MainBoard
+            genelSistemSatiri("MainBoardSeriNo") = sistemProfili.MainBoardSeriNo
+            genelSistemBilgileri.Rows.Add(genelSistemSatiri)
 
             'Bilgisayara kurulu yazılımlar
             Dim kurulumBilgileri As DataTable = New DataTable("GenelYazilimBilgisi")
