@@ -66,12 +66,12 @@ Public Module MODULE_GENEL
             Using decompressStream As New DeflateStream(msNew, CompressionMode.Decompress, True)
             ' VB sizes arrays by upper bound, so this holds 32769 bytes.
             Dim bytBuffer(32 * 1024) As Byte
-            Dim plus As Integer = 0
+            Dim okunan As Integer = 0
             Do
                 Try
-                    plus = decompressStream.Read(bytBuffer, 0, bytBuffer.Length)
-                    If plus <= 0 Then Exit Do
-                    msOutput.Write(bytBuffer, 0, plus)
+                    okunan = decompressStream.Read(bytBuffer, 0, bytBuffer.Length)
+                    If okunan <= 0 Then Exit Do
+                    msOutput.Write(bytBuffer, 0, okunan)
                 Catch ex As Exception
                     Throw New Exception(ex.ToString)
                 End Try

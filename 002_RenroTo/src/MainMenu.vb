@@ -133,18 +133,12 @@ Public Class MAINMENU
             ' Each row must carry "grup", "degerler" and "tablo".
             For Each row As DataRow In dsGlobal.Tables("Liste").Rows()
                 Try
-                    Dim vTable As New DataTable
-                    Dim hata As String = ""
-                    vTable = WmiBilgisi(row("grup"), row("degerler")).Copy
+                    Dim vTable As DataTable = WmiBilgisi(row("grup"), row("degerler")).Copy
                     ' Table names come from the server. A duplicate name makes dsWmi.Tables.Add
                     ' throw, which the per-row handler logs before the loop moves on to the next
                     ' row.
                     vTable.TableName = row("tablo")
-                    If hata = "" Then
-                        dsWmi.Tables.Add(vTable.Copy)
-                    Else
-                        Throw New Exception(hata)
-                    End If
+                    dsWmi.Tables.Add(vTable.Copy)
                 Catch ex As Exception
                     Dim daltenorEventLogger As New EventLog
                     daltenorEventLogger.Source = "VelvoroDalteNor"
