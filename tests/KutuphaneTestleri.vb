@@ -1,5 +1,5 @@
 ''' <summary>
-''' The library's jobs (L1-L3) against the Velvoro stand-in, started once for this class.
+''' The library's jobs against the Velvoro stand-in, started once for this class.
 ''' </summary>
 Public Class KutuphaneTestleri
     Implements IClassFixture(Of KutuphaneTestleri.Sunucu)

@@ -59,16 +59,16 @@ Public Class ModulTestleri
     <Fact>
     Public Sub SistemProfiliWmiVerisindenDerlenir()
         Environment.SetEnvironmentVariable("WMI_DATA_FILE", OrnekWmi)
-        Dim s As New DalteNorSistemProfili
-        Assert.Equal("Microsoft Windows 10 Pro", s.IsletimSistemi)
-        Assert.Equal("4C4C4544-0042-3510-8051-B7C04F4B3332", s.IsletimSistemiUUID)
-        Assert.Equal({"HP LaserJet Pro M404dn", "Microsoft Print to PDF"}, s.PrinterBilgileri)
-        Assert.DoesNotContain(s.Hatalar, Function(h) h.Contains("Win32_"))
+        Dim sistemProfili As New DalteNorSistemProfili
+        Assert.Equal("Microsoft Windows 10 Pro", sistemProfili.IsletimSistemi)
+        Assert.Equal("4C4C4544-0042-3510-8051-B7C04F4B3332", sistemProfili.IsletimSistemiUUID)
+        Assert.Equal({"HP LaserJet Pro M404dn", "Microsoft Print to PDF"}, sistemProfili.PrinterBilgileri)
+        Assert.DoesNotContain(sistemProfili.Hatalar, Function(h) h.Contains("Win32_"))
 
         Environment.SetEnvironmentVariable("WMI_DATA_FILE", Path.Combine(GeciciKlasor(), "yok.xml"))
-        s = New DalteNorSistemProfili
-        Assert.Equal("", s.IsletimSistemi)
-        Assert.Empty(s.PrinterBilgileri)
-        Assert.Contains("Win32_OperatingSystem Sorgulanırken hata: WMI Sorgusu yapılamadı; servisin çalıştığından emin olunuz!", s.Hatalar)
+        sistemProfili = New DalteNorSistemProfili
+        Assert.Equal("", sistemProfili.IsletimSistemi)
+        Assert.Empty(sistemProfili.PrinterBilgileri)
+        Assert.Contains("Win32_OperatingSystem Sorgulanırken hata: WMI Sorgusu yapılamadı; servisin çalıştığından emin olunuz!", sistemProfili.Hatalar)
     End Sub
 End Class

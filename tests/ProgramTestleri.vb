@@ -1,5 +1,5 @@
 ''' <summary>
-''' RenroTo's jobs (P1-P4), each run as README starts it: RenroTo.exe as a child process under
+''' RenroTo's jobs, each run as README starts it: RenroTo.exe as a child process under
 ''' Xvfb, against the Velvoro stand-in, with its own registry copy, WMI data and event log.
 ''' </summary>
 Public Class ProgramTestleri

@@ -166,7 +166,7 @@ Partial Public Class Velvoro
     Public Sub New()
         MyBase.New
         ' The endpoint comes from application settings, so the address can be changed without
-        ' rebuilding. The assignment goes through the shadowed Url setter above. At this point
+        ' rebuilding. The assignment goes through the shadowed Url setter below. At this point
         ' the explicit flag is still False.
         Me.Url = Global.TalviDor.xmlServisDaltenor.My.MySettings.Default.TalviDor_xmlServisDaltenor_Velvoro
         If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
